@@ -1,4 +1,6 @@
 Public Class Form10
+    'グラフ描画用フラグ
+    Private drawflag As Boolean
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' When NEWF is 999 nothing is read, computed or drawn, so every result box stays blank.

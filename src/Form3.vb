@@ -11,7 +11,7 @@ Public Class Form3
     ''' WH_CBT and HCBT_ACTIVATE are the Win32 CBT hook id and activation code; the SWP flags move a
     ''' window without resizing, reordering or activating it.
     ''' </summary>
-    Private Const WH_CBT As Integer = 5
+    Public Const WH_CBT As Integer = 5
     Private Const HCBT_ACTIVATE As Integer = 5
     Private Const SWP_NOSIZE As Integer = &H1
     Private Const SWP_NOZORDER As Integer = &H4
@@ -268,6 +268,9 @@ Public Class Form3
         If D(5) < 3 Then
             Msg = MsgBox("変化点数は3以上です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         ElseIf D(5) > 12 Then
+            ' Back to the cleared count first: Paint draws D(5) points while the message is up, and X
+            ' and Y hold only twelve.
+            D(5) = 0
             Msg = MsgBox("変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         End If
         ' Msg is 1 only when a range message was shown, so a valid count falls through and is

@@ -487,11 +487,11 @@ LABEL49:
 
         ' -6 is GWL_HINSTANCE, the module handle of this window. The hook is limited to the
         ' current thread, so only this UI thread's windows pass through CBTProc.
-        hInstance = GetWindowLong(Me.Handle, -6)
-        threadId = GetCurrentThreadId()
+        hInstance = Form3.GetWindowLong(Me.Handle, -6)
+        threadId = Form3.GetCurrentThreadId()
 
         ' フック開始
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, hInstance, threadId)
+        intHookProcHandle = Form3.SetWindowsHookEx(Form3.WH_CBT, AddressOf CBTProc, hInstance, threadId)
 
         ' フック開始成功
         If intHookProcHandle Then

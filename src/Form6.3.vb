@@ -468,9 +468,9 @@ Partial Public Class Form6
             Dim posX As Integer = 600
             Dim posY As Integer = 600
 
-            Call SetWindowPos(wParam, IntPtr.Zero, posX, posY, 0, 0, 21)
+            Call Form3.SetWindowPos(wParam, IntPtr.Zero, posX, posY, 0, 0, 21)
 
-            UnhookWindowsHookEx(intHookProcHandle)
+            Form3.UnhookWindowsHookEx(intHookProcHandle)
         End If
         ' Returning 0 lets the activation go ahead.
         CBTProc = 0

@@ -178,98 +178,7 @@ Public Class Form9
         C(13) = C(11)
 
         C(18) = C(11)
-        '---<不完全完井>---------------------------------------------------
-        H0 = C(2) - C(4)      'H0=Hw-Ho
-        Select Case MODEL
-            '^^^^^<定常状態>^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
-            Case 1
-                Select Case C(0)
-                    '&&&<不透水層に達する井戸>
-                    Case 2
-                        If IDO = 1 Then
-                            ' Every Log(C(11)/C(12)) form needs C(11) greater than C(12). At
-                            ' equality the log is 0, and the Double division yields Infinity
-                            ' instead of raising an error.
-                            C(14) = PI * C(8) * (C(2) ^ 2 - H0 ^ 2) / Log(C(11) / C(12))
-                            TEKIYOU = 3
-                        Else
-                            If SOKO = 1 Then
-                                C(14) = 4 * C(8) * C(12) * (C(2) - H0)
-                                TEKIYOU = 5
-                            Else
-                                ' RAMDA1 is saved to record 77 and must match the multiplier
-                                ' repeated inline in the next formula.
-                                RAMDA1 = Sqrt((NAISUI + 0.5 * C(12)) / H0) * ((2 * H0 - NAISUI) / H0) ^ 0.25
-                                C(14) = PI * C(8) * (C(2) ^ 2 - H0 ^ 2) / Log(C(11) / C(12)) * Sqrt((NAISUI + 0.5 * C(12)) / H0) * ((2 * H0 - NAISUI) / H0) ^ 0.25
-                                TEKIYOU = 4
-                            End If
-                        End If
-                    Case Else
-                        If IDO = 1 Then
-                            C(14) = 2 * PI * C(8) * C(3) * (C(2) - H0) / Log(C(11) / C(12))
-                            TEKIYOU = 1
-                        Else
-                            ' Here GKAN holds a correction factor rather than the spacing, and it
-                            ' is still saved to record 76 at the end.
-                            GKAN = (NAISUI / C(3)) * (1 + 7 * Sqrt(C(12) / (2 * NAISUI)) * Cos(PI * NAISUI / (2 * C(3))))
-                            C(14) = 2 * PI * C(8) * C(3) * (C(2) - H0) / Log(C(11) / C(12)) * GKAN
-                            TEKIYOU = 2
-                        End If
-                End Select
-            Case Else
-                '^^^^^<ウェル中心軸上で求める>^^^^^^^^^^^^^^^^^^^^^
-                Select Case C(0)
-                    Case 2       '不透水層に達する井戸の場合
-                        If IDO = 1 Then
-                            If FUTO = 1 Then
-                                C(14) = PI * C(8) * C(4) / (Log(2 * C(11) / C(12))) * LL
-                                TEKIYOU = 10
-                            Else
-                                C(14) = C(8) * (C(2) ^ 2 - H0 ^ 2) / C(11) * LL
-                                TEKIYOU = 8
-                            End If
-                        Else
-                            C(14) = C(8) * (C(2) ^ 2 - H0 ^ 2) / C(11) * (0.73 + 0.27 * (C(4) / C(2))) * LL
-                            TEKIYOU = 9
-                        End If
-                    Case Else
-                        If IDO = 1 Then
-                            C(14) = 2 * C(8) * C(3) * (C(2) - H0) / C(11) * LL
-                            TEKIYOU = 6
-                        Else
-                            RAMDA2 = NAISUI / C(3)
-                            Dim I4 As Double = RAMDA2
-                            ' RAMDA1 comes from a piecewise-linear table over RAMDA2 with points
-                            ' 0→2, 0.04→1.5, 0.06→1.25, 0.1→1, 0.2→0.7, 0.28→0.5, 0.4→0.35,
-                            ' 0.6→0.15, 0.8→0.05 and 1→0. For example, 0.15 gives 0.85.
-                            ' Neighbouring pieces meet at their shared ends, so Select Case taking
-                            ' the first match changes nothing there. Outside 0 to 1 no case
-                            ' matches, and RAMDA1 keeps the value read from record 77.
-                            Select Case I4
-                                Case 0 To 0.04
-                                    RAMDA1 = 2 - 0.5 * RAMDA2 / 0.04
-                                Case 0.04 To 0.06
-                                    RAMDA1 = 1.5 - 0.25 * (RAMDA2 - 0.04) / 0.02
-                                Case 0.06 To 0.1
-                                    RAMDA1 = 1.25 - 0.25 * (RAMDA2 - 0.06) / 0.04
-                                Case 0.1 To 0.2
-                                    RAMDA1 = 1 - 0.3 * (RAMDA2 - 0.1) / 0.1
-                                Case 0.2 To 0.28
-                                    RAMDA1 = 0.7 - 0.2 * (RAMDA2 - 0.2) / 0.08
-                                Case 0.28 To 0.4
-                                    RAMDA1 = 0.5 - 0.15 * (RAMDA2 - 0.28) / 0.12
-                                Case 0.4 To 0.6
-                                    RAMDA1 = 0.35 - 0.2 * (RAMDA2 - 0.4) / 0.2
-                                Case 0.6 To 0.8
-                                    RAMDA1 = 0.15 - 0.1 * (RAMDA2 - 0.6) / 0.2
-                                Case 0.8 To 1
-                                    RAMDA1 = 0.05 - 0.05 * (RAMDA2 - 0.8) / 0.2
-                            End Select
-                            C(14) = 2 * C(8) * C(3) * (C(2) - H0) / (C(11) + RAMDA1 * C(3)) * LL
-                            TEKIYOU = 7
-                        End If
-                End Select
-        End Select
+        C(14) = TEIZYOUQ(C(4), C(8), C(11))
         C(19) = C(14)
         ' C(10) multiplies the calculated total into the design total, as the footnote label
         ' states. A total of 1.2 m3/min times 1.2 gives 1.44; with C(5) = 0.05 per well, C(16) is
@@ -321,6 +230,104 @@ Public Class Form9
         Exit Sub
 
     End Sub
+
+    ''' <summary>
+    ''' 計画低下量 S、透水係数 K、影響半径 R に対する定常状態の総揚水量。Form11 は各段の値で呼ぶ。
+    ''' </summary>
+    Friend Shared Function TEIZYOUQ(ByVal S As Double, ByVal K As Double, ByVal R As Double) As Double
+        '---<不完全完井>---------------------------------------------------
+        H0 = C(2) - S      'H0=Hw-Ho
+        Select Case MODEL
+            '^^^^^<定常状態>^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^^
+            Case 1
+                Select Case C(0)
+                    '&&&<不透水層に達する井戸>
+                    Case 2
+                        If IDO = 1 Then
+                            ' Every Log(R/C(12)) form needs R greater than C(12). At
+                            ' equality the log is 0, and the Double division yields Infinity
+                            ' instead of raising an error.
+                            TEIZYOUQ = PI * K * (C(2) ^ 2 - H0 ^ 2) / Log(R / C(12))
+                            TEKIYOU = 3
+                        Else
+                            If SOKO = 1 Then
+                                TEIZYOUQ = 4 * K * C(12) * (C(2) - H0)
+                                TEKIYOU = 5
+                            Else
+                                ' RAMDA1 is saved to record 77 and must match the multiplier
+                                ' repeated inline in the next formula.
+                                RAMDA1 = Sqrt((NAISUI + 0.5 * C(12)) / H0) * ((2 * H0 - NAISUI) / H0) ^ 0.25
+                                TEIZYOUQ = PI * K * (C(2) ^ 2 - H0 ^ 2) / Log(R / C(12)) * Sqrt((NAISUI + 0.5 * C(12)) / H0) * ((2 * H0 - NAISUI) / H0) ^ 0.25
+                                TEKIYOU = 4
+                            End If
+                        End If
+                    Case Else
+                        If IDO = 1 Then
+                            TEIZYOUQ = 2 * PI * K * C(3) * (C(2) - H0) / Log(R / C(12))
+                            TEKIYOU = 1
+                        Else
+                            ' Here GKAN holds a correction factor rather than the spacing, and it
+                            ' is still saved to record 76 at the end.
+                            GKAN = (NAISUI / C(3)) * (1 + 7 * Sqrt(C(12) / (2 * NAISUI)) * Cos(PI * NAISUI / (2 * C(3))))
+                            TEIZYOUQ = 2 * PI * K * C(3) * (C(2) - H0) / Log(R / C(12)) * GKAN
+                            TEKIYOU = 2
+                        End If
+                End Select
+            Case Else
+                '^^^^^<ウェル中心軸上で求める>^^^^^^^^^^^^^^^^^^^^^
+                Select Case C(0)
+                    Case 2       '不透水層に達する井戸の場合
+                        If IDO = 1 Then
+                            If FUTO = 1 Then
+                                TEIZYOUQ = PI * K * S / (Log(2 * R / C(12))) * LL
+                                TEKIYOU = 10
+                            Else
+                                TEIZYOUQ = K * (C(2) ^ 2 - H0 ^ 2) / R * LL
+                                TEKIYOU = 8
+                            End If
+                        Else
+                            TEIZYOUQ = K * (C(2) ^ 2 - H0 ^ 2) / R * (0.73 + 0.27 * (S / C(2))) * LL
+                            TEKIYOU = 9
+                        End If
+                    Case Else
+                        If IDO = 1 Then
+                            TEIZYOUQ = 2 * K * C(3) * (C(2) - H0) / R * LL
+                            TEKIYOU = 6
+                        Else
+                            RAMDA2 = NAISUI / C(3)
+                            Dim I4 As Double = RAMDA2
+                            ' RAMDA1 comes from a piecewise-linear table over RAMDA2 with points
+                            ' 0→2, 0.04→1.5, 0.06→1.25, 0.1→1, 0.2→0.7, 0.28→0.5, 0.4→0.35,
+                            ' 0.6→0.15, 0.8→0.05 and 1→0. For example, 0.15 gives 0.85.
+                            ' Neighbouring pieces meet at their shared ends, so Select Case taking
+                            ' the first match changes nothing there. Outside 0 to 1 no case
+                            ' matches, and RAMDA1 keeps the value read from record 77.
+                            Select Case I4
+                                Case 0 To 0.04
+                                    RAMDA1 = 2 - 0.5 * RAMDA2 / 0.04
+                                Case 0.04 To 0.06
+                                    RAMDA1 = 1.5 - 0.25 * (RAMDA2 - 0.04) / 0.02
+                                Case 0.06 To 0.1
+                                    RAMDA1 = 1.25 - 0.25 * (RAMDA2 - 0.06) / 0.04
+                                Case 0.1 To 0.2
+                                    RAMDA1 = 1 - 0.3 * (RAMDA2 - 0.1) / 0.1
+                                Case 0.2 To 0.28
+                                    RAMDA1 = 0.7 - 0.2 * (RAMDA2 - 0.2) / 0.08
+                                Case 0.28 To 0.4
+                                    RAMDA1 = 0.5 - 0.15 * (RAMDA2 - 0.28) / 0.12
+                                Case 0.4 To 0.6
+                                    RAMDA1 = 0.35 - 0.2 * (RAMDA2 - 0.4) / 0.2
+                                Case 0.6 To 0.8
+                                    RAMDA1 = 0.15 - 0.1 * (RAMDA2 - 0.6) / 0.2
+                                Case 0.8 To 1
+                                    RAMDA1 = 0.05 - 0.05 * (RAMDA2 - 0.8) / 0.2
+                            End Select
+                            TEIZYOUQ = 2 * K * C(3) * (C(2) - H0) / (R + RAMDA1 * C(3)) * LL
+                            TEKIYOU = 7
+                        End If
+                End Select
+        End Select
+    End Function
 
     Private Sub TabPage902_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage902.Click
         ' Steady mode has no unsteady results to change, so the click is ignored.
