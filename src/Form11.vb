@@ -55,7 +55,7 @@ Public Class Form11
 
     '定常状態：影響半径は全体の R、EIKYO = 1 の内部計算時は各段の s と k から
     Private Sub TEIZYOU()
-        Dim tbl As DataTable = NewTable("段", "s (m)", "k (m/min)", "R (m)", "Q (m3/min)", "設計Q (m3/min)", "必要本数 (本)", "設置本数 (本)")
+        Dim tbl As DataTable = NewTable("段", "s (m)", "k (m/min)", "R (m)", "Q (m3/min)", "設計Q", "必要本数", "設置本数")
         Dim S, K, R, N As Double
         TextBox1101.Text = ""
         For I = 1 To D(13)
@@ -79,7 +79,7 @@ Public Class Form11
 
     '非定常状態：透水量係数は KS(8) = 0 のとき各段の k × T(18)、1 のとき T(19)
     Private Sub HITEIZYOU()
-        Dim tbl As DataTable = NewTable("段", "s (m)", "k (m/min)", "Q (m3/min)", "設計Q (m3/min)", "必要本数 (本)", "設置本数 (本)")
+        Dim tbl As DataTable = NewTable("段", "s (m)", "k (m/min)", "Q (m3/min)", "設計Q", "必要本数", "設置本数")
         Dim S, K, TK, N As Double
         TextBox1102.Text = ""
         For I = 1 To D(13)

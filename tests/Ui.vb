@@ -23,6 +23,7 @@ Public Module Ui
 
     ''' <summary>A fresh copy of data/sample.dat as the data file, and the flags of a new start.</summary>
     Public Sub UseSample()
+        If savefile IsNot Nothing AndAlso Path.GetFileName(savefile).StartsWith("wp6-") Then File.Delete(savefile)
         savefile = Path.Combine(Path.GetTempPath(), "wp6-" & Guid.NewGuid().ToString("N") & ".dat")
         File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "sample.dat"), savefile)
         ' A fresh start: nothing loaded yet.
