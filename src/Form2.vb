@@ -27,6 +27,7 @@ Public Class Form2
 
         FileGet(filenum, TOUSUI, 650) '透水係数単位
         FileGet(filenum, KANZAN, 651)   '換算値
+        FileGet(filenum, C(0), 38)   '地下水状態
         FileGet(filenum, MODEL, 70)  '適用モデル
         FileGet(filenum, IDO, 71)    '井戸の貫入状態
         FileGet(filenum, FUTO, 72)    '不透水層の深さ
@@ -104,8 +105,6 @@ Public Class Form2
         End If
 
 
-        ' C(0) is not read from the file here, so its current global value decides the groundwater
-        ' option.
         If C(0) = 2 Then
             RadioButton13.Checked = True
         ElseIf C(0) = 1 Then
@@ -165,8 +164,7 @@ Public Class Form2
 
         If RadioButton13.Checked Then  '不圧地下水
             C(0) = 2
-            ' C(0) and U(39) always hold the same code and are written to records 38 and 707. Load
-            ' reads neither back.
+            ' C(0) and U(39) always hold the same code and are written to records 38 and 707.
             U(39) = 2
         ElseIf RadioButton14.Checked Then   '被圧地下水
             C(0) = 1

@@ -84,27 +84,27 @@ Public Class Form9
             TextBox901.Text = Format(C(12), "###,##0.000")  '計算結果・仮想井戸半径
             TextBox902.Text = Format(C(13), "###,##0.000")  '計算結果・影響半径
             TextBox903.Text = Format(C(14), "###,##0.000")  '計算結果・総揚水量
-            TextBox904.Text = Format(C(15), "###,##0.000")  '計算結果・1本当り可能揚水量
+            TextBox904.Text = Format(C(5), "###,##0.000")   '計算結果・1本当り可能揚水量
             TextBox905.Text = Format(C(16), "###,##0.000")  '計算結果・総必要本数
             TextBox906.Text = Format(C(17), "###,##0.000")  '設計値・仮想井戸半径
             TextBox907.Text = Format(C(18), "###,##0.000")  '設計値・影響半径
-            TextBox908.Text = Format(C(19), "###,##0.000")  '設計値・総揚水量
-            TextBox909.Text = Format(C(20), "###,##0.000")  '設計値・1本当り可能揚水量
+            TextBox908.Text = Format(C(20), "###,##0.000")  '設計値・総揚水量
+            TextBox909.Text = Format(C(5), "###,##0.000")   '設計値・1本当り可能揚水量
             TextBox910.Text = Format(C(21), "###,##0")      'ウェルポイント総必要本数
-            TextBox911.Text = Format(D(13), "###,##0")      'ウェルポイント総設置数
+            TextBox911.Text = Format(C(22), "###,##0")      'ウェルポイント総設置数
         End If
         If D(0) = 2 Then
             TextBox912.Text = Format(U(14), "###,##0.000")  '計算結果・仮想井戸半径
             TextBox913.Text = Format(U(15), "###,##0.000")  '計算結果・影響半径
             TextBox914.Text = Format(U(16), "###,##0.000")  '計算結果・総揚水量
-            TextBox915.Text = Format(U(17), "###,##0.000")  '計算結果・1本当り可能揚水量
+            TextBox915.Text = Format(U(3), "###,##0.000")   '計算結果・1本当り可能揚水量
             TextBox916.Text = Format(U(18), "###,##0.000")  '計算結果・総必要本数
             TextBox917.Text = Format(U(19), "###,##0.000")  '設計値・仮想井戸半径
             TextBox918.Text = Format(U(20), "###,##0.000")  '設計値・影響半径
-            TextBox919.Text = Format(U(21), "###,##0.000")  '設計値・総揚水量
-            TextBox920.Text = Format(U(22), "###,##0.000")  '設計値・1本当り可能揚水量
+            TextBox919.Text = Format(U(22), "###,##0.000")  '設計値・総揚水量
+            TextBox920.Text = Format(U(3), "###,##0.000")   '設計値・1本当り可能揚水量
             TextBox921.Text = Format(U(23), "###,##0")      'ウェルポイント総必要本数
-            TextBox922.Text = Format(D(13), "###,##0")      'ウェルポイント総設置数
+            TextBox922.Text = Format(U(24), "###,##0")      'ウェルポイント総設置数
         End If
     End Sub
     Private Sub TabPage901_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage901.Click

@@ -46,17 +46,22 @@
     End Sub
 
     <Test> Public Sub Form9SavesSteadyAndUnsteadyResults()
+        ' Form9 opened again from Form8 shows what 計算処理 saved.
+        Dim reopened = Function(names As String()) FromForm8("Button801", Function(f As Form9) names.Select(Function(n) Ctl(Of TextBox)(f, n).Text).ToArray())
         ' R, Q, design Q, required (calculated and rounded), installed, message
         Dim steady = Form9Calc("TextBox902", "TextBox903", "TextBox908", "TextBox905", "TextBox910", "TextBox911", "TextBox1")
         Assert.That(steady, [Is].EqualTo({"90.000", "0.463", "0.556", "13.889", "14", "70", "ウェルポイント総設置数を変更する必要はありません"}))
         Assert.That({GetDouble(119), GetDouble(127), GetDouble(128)}, [Is].EqualTo({90, 14, 70}))
         Assert.That(GetDouble(126), [Is].EqualTo(0.5556).Within(0.0001))
         Assert.That(GetInteger(79), [Is].EqualTo(3))
+        ' q, design Q, q, installed
+        Assert.That(reopened({"TextBox904", "TextBox908", "TextBox909", "TextBox911"}), [Is].EqualTo({"0.040", "0.556", "0.040", "70"}))
 
         Put(3, 2.0)     ' D(0): 非定常
         Dim unsteady = Form9Calc("TextBox914", "TextBox919", "TextBox921", "TextBox922")
         Assert.That(unsteady, [Is].EqualTo({"0.255", "0.305", "8", "70"}))
         Assert.That({GetDouble(257), GetDouble(258)}, [Is].EqualTo({8, 70}))
+        Assert.That(reopened({"TextBox915", "TextBox919", "TextBox920", "TextBox922"}), [Is].EqualTo({"0.040", "0.305", "0.040", "70"}))
     End Sub
 
     <Test> Public Sub Form9AsksAgainForAnInstalledCountBelowTheRequiredOne()

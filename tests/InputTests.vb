@@ -16,7 +16,16 @@
     End Function
 
     <Test> Public Sub Form2SavesTheOptionsAndFormulaAndShowsThemOnReopening()
-        Dim shown As Boolean
+        Dim unconfined, shown As Boolean
+        ' The sample's 不圧 (record 38) is shown, though C(0) = 0 in memory; OK keeps formula 3.
+        Ui.Steps(OnForm(Of Form2)(Sub(f)
+                                      unconfined = Checked(f, "RadioButton13")
+                                      Click(f, "Button201")
+                                  End Sub))
+        Call New Form2().ShowDialog()
+        Assert.That(unconfined)
+        Assert.That({GetDouble(38), GetInteger(79)}, [Is].EqualTo({2, 3}))
+
         ' 非定常, 周長から, 断面二次元, 被圧 (the sample's 完全貫入 stays): formula 6
         Ui.Steps(OnForm(Of Form2)(Sub(f)
                                       Check(f, "Radio202", "Radio206", "RadioButton12", "RadioButton14")
