@@ -688,6 +688,10 @@ Public Class Form10
         X4 = 240 + L(0, 0) * XSSCALE
         Y4 = Y5 + SX(0, 0) * YSSCALE
         gr.DrawBezier(Pens.Black, X1, Y1, X2, Y2, X3, Y3, X4, Y4)
+        gr.Dispose()
+        br.Dispose()
+        p.Dispose()
+        hStringFormat.Dispose()
 
     End Sub
     '非定常グラフ
@@ -877,6 +881,10 @@ Public Class Form10
         X4 = 240 + L(1, 0) * XSSCALE
         Y4 = Y5 + SX(1, 0) * YSSCALE
         gr.DrawBezier(Pens.Black, X1, Y1, X2, Y2, X3, Y3, X4, Y4)
+        gr.Dispose()
+        br.Dispose()
+        p.Dispose()
+        hStringFormat.Dispose()
     End Sub
     Private Sub GraphicsCALC()
 

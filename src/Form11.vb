@@ -70,7 +70,7 @@ Public Class Form11
                 R = 3000 * S * Math.Sqrt(K / 60)
             End If
             Q = Form9.TEIZYOUQ(S, K, R)
-            N = Math.Round(Q * C(10) / C(5) + 0.5)
+            N = Math.Ceiling(Q * C(10) / C(5))
             tbl.Rows.Add(I, Format(S, "###,##0.000"), Format(K, "0.000000"), Format(R, "###,##0.000"), Format(Q, "###,##0.000"), Format(Q * C(10), "###,##0.000"), N, W(0, I - 1))
             TextBox1101.Text = TextBox1101.Text & Hantei(N)
         Next
@@ -94,7 +94,7 @@ Public Class Form11
             U1 = ((D(10) ^ 2) * U(8)) / (4 * TK * U(9))
             Q11 = Math.Log(2.25 / (4 * U1))
             Q = (TK * S) / (0.0796 * Q11)
-            N = Math.Round(Q * U(10) / U(3) + 0.5)
+            N = Math.Ceiling(Q * U(10) / U(3))
             tbl.Rows.Add(I, Format(S, "###,##0.000"), Format(K, "0.000000"), Format(Q, "###,##0.000"), Format(Q * U(10), "###,##0.000"), N, W(0, I - 1))
             TextBox1102.Text = TextBox1102.Text & Hantei(N)
         Next

@@ -20,11 +20,11 @@ Public Class Form13
         TextBox1301.Text = PONP
         If D(0) = 1 Or D(0) = 3 Then
             TextBox1302.Text = Format(C(20), "###,##0.000")
-            TextBox1304.Text = Format(Math.Round(C(20) / PONPQ + 0.5), "###,##0")
+            TextBox1304.Text = Format(Math.Ceiling(C(20) / PONPQ), "###,##0")
         End If
         If D(0) = 2 Or D(0) = 3 Then
             TextBox1303.Text = Format(U(22), "###,##0.000")
-            TextBox1305.Text = Format(Math.Round(U(22) / PONPQ + 0.5), "###,##0")
+            TextBox1305.Text = Format(Math.Ceiling(U(22) / PONPQ), "###,##0")
         End If
     End Sub
 

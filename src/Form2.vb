@@ -114,13 +114,13 @@ Public Class Form2
         If IDO = 1 Then
             RadioButton15.Checked = True
         ElseIf IDO = 2 Then
-            RadioButton15.Checked = False
+            RadioButton16.Checked = True
         End If
 
         If FUTO = 1 Then
             RadioButton17.Checked = True
-        ElseIf IDO = 2 Then
-            RadioButton16.Checked = True
+        ElseIf FUTO = 2 Then
+            RadioButton17.Checked = False
         End If
 
         ' Button201 saves 2 when unchecked, so any value other than 1 clears the option.

@@ -23,6 +23,8 @@ Public Class Form3
     ''' </summary>
     Dim intHookProcHandle As Integer 'フック・プロシージャ・ハンドル
     Delegate Function tagCBTProc(ByVal nCode As Integer, ByVal wParam As IntPtr, ByVal lParam As Integer) As Integer 'Delegateプロシージャ宣言
+    ''' <summary>The delegate handed to SetWindowsHookEx, held here so that it lives as long as the hook.</summary>
+    Dim hookProc As tagCBTProc = AddressOf CBTProc
 
     ' 低レベルの GetWindowLong 関数を実行します。
     <System.Runtime.InteropServices.DllImport("user32.dll", EntryPoint:="GetWindowLongA", CharSet:=System.Runtime.InteropServices.CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> Public Shared Function GetWindowLong(ByVal hWnd As System.IntPtr, ByVal nIndex As Integer) As System.IntPtr
@@ -212,6 +214,8 @@ Public Class Form3
     ' 任意形状範囲の設定
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
+        ' An entry that is no number is reported at InputError, which closes the file too.
+        On Error GoTo InputError
         PictureBoxCls()
 
         ' D(4) to D(10) are cleared so that no value from the previous run is saved with the new
@@ -228,9 +232,6 @@ Public Class Form3
                 Exit Sub
             Else
                 D(4) = TextBox302.Text
-                ' Record 7 is written before the remaining checks, so it stays written even if a
-                ' later check exits.
-                FilePut(1, D(4), 7)
             End If
         End If
         ' 断面２次元浸透延長
@@ -273,8 +274,8 @@ Public Class Form3
             D(5) = 0
             Msg = MsgBox("変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         End If
-        ' Msg is 1 only when a range message was shown, so a valid count falls through and is
-        ' saved to record 8.
+        ' Msg is 1 only when a range message was shown, so a valid count falls through; it is
+        ' saved to record 8 with the outline.
         If Msg = 1 Then
             ' OK
             TextBoxCls()
@@ -282,8 +283,6 @@ Public Class Form3
             ff1(0) = filenum
             FileClose(ff1)
             Exit Sub
-        Else
-            FilePut(1, D(5), 8)
         End If
         ' Unused point slots are zeroed so that records for points beyond D(5) are saved as 0.
         For I = 0 To 11
@@ -527,7 +526,7 @@ InputEnd:
         ' when it activates.
         hInst = GetWindowLong(Me.Handle, GWL_HINSTANCE)
         dwThreadID = GetCurrentThreadId()
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, hInst, dwThreadID) 'MsgBoxのOKボタンのあるスクリーン座標を獲得
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, hookProc, hInst, dwThreadID) 'MsgBoxのOKボタンのあるスクリーン座標を獲得
         ' If the hook cannot be set, no question is asked and Msg stays 0, so the save below goes
         ' ahead.
         If intHookProcHandle <> 0 Then 'フックに成功したか？
@@ -632,6 +631,11 @@ InputEnd:
         ' NEW3 = 9999 marks the area, perimeter, centroid and radius as computed.
         NEW3 = 9999     ' 面積、周長、重心、形状範囲計算済
         Me.Close()
+        Exit Sub
+' Reached when an entry cannot be converted to a number.
+InputError:
+        Msg = MsgBox(Err.Description, MsgBoxStyle.OkOnly, "データ入力ミス")
+        FileClose(filenum)
     End Sub
     ''' <summary>
     ''' Cancel: No closes the dialog; Yes clears the input and sets NEW3 to 999 for re-entry.
@@ -692,7 +696,10 @@ InputEnd:
             Call g.DrawEllipse(System.Drawing.Pens.Black, X1 - 2, Y1 - 2, 4, 4)
             Call g.DrawString(TBNO, Me.Font, b, X1, Y1)
         Next I
+        ' The brush and the bitmap that bp replaces are released too.
         g.Dispose()
+        b.Dispose()
+        If PictureBox301.Image IsNot Nothing Then PictureBox301.Image.Dispose()
         PictureBox301.Image = bp
     End Sub
     ' Graphics計算処理
@@ -1068,7 +1075,10 @@ InputEnd:
         TextBox327.Text = ""
     End Sub
     Private Sub PictureBoxCls()
-        ' PictureBox301のクリア
+        ' PictureBox301のクリア; Paint draws nothing until the next GraphicsCALC.
+        drawflag = False
+        If PictureBox301.Image IsNot Nothing Then PictureBox301.Image.Dispose()
+        PictureBox301.Image = Nothing
         PictureBox301.Refresh()
     End Sub
     ''' <summary>

@@ -7,6 +7,8 @@ Partial Public Class Form6
         ' or the No answer at the end.
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
+        ' An entry that is no number is reported at LABEL190, which closes the file too.
+        On Error GoTo LABEL190
         Call PictureBoxCls()
         If D(2) = 2 Then
             If TextBox602.Text = "" Then
@@ -15,12 +17,6 @@ Partial Public Class Form6
                 Exit Sub
             End If
             D(11) = CDbl(TextBox602.Text)
-            ' These records are written before any other check passes, so they stay in the file
-            ' even if the entry is later rejected or answered No. Record 64 is written again from
-            ' D(11) in the save loop.
-            FilePut(filenum, D(11), 49)
-            FilePut(filenum, D(11), 61)
-            FilePut(filenum, D(11), 64)
 
         End If
         If TextBox604.Text = "" Then
@@ -491,7 +487,7 @@ LABEL49:
         threadId = Form3.GetCurrentThreadId()
 
         ' フック開始
-        intHookProcHandle = Form3.SetWindowsHookEx(Form3.WH_CBT, AddressOf CBTProc, hInstance, threadId)
+        intHookProcHandle = Form3.SetWindowsHookEx(Form3.WH_CBT, hookProc, hInstance, threadId)
 
         ' フック開始成功
         If intHookProcHandle Then
@@ -507,6 +503,11 @@ LABEL49:
             Call PictureBoxCls()
         Else
             Call GraphicsCALC()
+            ' An entered R is also the steady and unsteady R, C(11) and U(11).
+            If D(2) = 2 Then
+                FilePut(filenum, D(11), 49)
+                FilePut(filenum, D(11), 61)
+            End If
             ' Records 64 to 68 receive D(11) to D(15).
             J = 64
             For I = 11 To 15
@@ -558,5 +559,10 @@ LABEL180:
         Me.DialogResult = DialogResult.OK
         Dim newForm As New Form6
         newForm.ShowDialog()
+        Exit Sub
+' Reached when an entry cannot be converted to a number.
+LABEL190:
+        Msg2 = MsgBox(Err.Description, MsgBoxStyle.OkOnly, "データ入力ミス")
+        FileClose(filenum)
     End Sub
 End Class

@@ -5,6 +5,8 @@ Partial Public Class Form6
     Private drawflag As Boolean
     'CBTフックのプロシージャハンドル入力用変数
     Private intHookProcHandle As Integer
+    ' The delegate handed to SetWindowsHookEx, held here so that it lives as long as the hook.
+    Private hookProc As Form3.tagCBTProc = AddressOf CBTProc
 
     Friend WithEvents TextBox602 As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox601 As System.Windows.Forms.PictureBox
@@ -148,8 +150,11 @@ Partial Public Class Form6
                 PG.DrawString(TBNO, Me.Font, mySolidBrush, X1 - 6, Y1 - 16)
             Next
         Next
-        ' The Graphics object is released before the bitmap is handed to the picture box.
+        ' The Graphics object and brush are released before the bitmap is handed to the picture
+        ' box, and so is the bitmap it replaces.
         PG.Dispose()
+        mySolidBrush.Dispose()
+        If PictureBox601.Image IsNot Nothing Then PictureBox601.Image.Dispose()
         PictureBox601.Image = MyBitmap
 
 
@@ -415,6 +420,10 @@ Partial Public Class Form6
 
     'PictureBoxをクリア
     Private Sub PictureBoxCls()
+        ' Paint draws nothing until the next GraphicsCALC.
+        drawflag = False
+        If PictureBox601.Image IsNot Nothing Then PictureBox601.Image.Dispose()
+        PictureBox601.Image = Nothing
         PictureBox601.Refresh()
     End Sub
 

@@ -115,7 +115,7 @@ Public Class Form9
             Do
                 ' The prompt repeats until the entry is at least the required count C(21).
                 DAT1 = InputBox("ウェルポイント設置本数を入力してください", "ウェルポイント設置本数を入力", , 384, 344)
-                C(22) = DAT1
+                C(22) = Val(DAT1)
                 If C(22) < C(21) Then
                     MsgBox("ウェルポイント設置本数は決定値以上を入力", , "ウェルポイント設置本数の入力ミス")
                 End If
@@ -189,9 +189,8 @@ Public Class Form9
 
         C(16) = C(20) / C(5)
 
-        ' Math.Round rounds halves to even, so adding 0.5 rounds up only when the count has a
-        ' fraction. 28.8 gives 29, but an exact 28 gives 28 and an exact 29 gives 30.
-        C(21) = Round(C(16) + 0.5)
+        ' The required count is rounded up: 28.8 gives 29, and an exact 28 or 29 stays as it is.
+        C(21) = Ceiling(C(16))
         ' The installed count C(22) is set to D(12) on both branches. Only the message tells the
         ' user whether the required count exceeds it.
         If C(21) <= D(12) Then
@@ -338,7 +337,7 @@ Public Class Form9
         If Msg = 6 Then
             Do
                 DAT1 = InputBox("ウェルポイント設置本数を入力してください", "ウェルポイント設置本数を入力", , 384, 344)
-                U(24) = DAT1
+                U(24) = Val(DAT1)
                 If U(24) < U(23) Then
                     MsgBox("ウェルポイント設置本数は決定値以上を入力", , "ウェルポイント設置本数の入力ミス")
                 End If
@@ -420,8 +419,8 @@ Public Class Form9
         U(18) = U(22) / U(3)
 
 
-        ' This uses the same half-to-even rounding as the steady count.
-        U(23) = Round(U(18) + 0.5)
+        ' Rounded up as the steady count is.
+        U(23) = Ceiling(U(18))
         If U(23) <= D(12) Then
             U(24) = D(12)
 

@@ -70,7 +70,7 @@
                                       Click(f, "Button903")
                                       GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(Of TabPage)(f, "TabPage901"), {EventArgs.Empty})
                                   End Sub),
-                 Answer(DialogResult.Yes), Type("10"), Answer(DialogResult.OK), Type("80"),
+                 Answer(DialogResult.Yes), Type(""), Answer(DialogResult.OK), Type("10"), Answer(DialogResult.OK), Type("80"),
                  OnForm(Of Form9)(Sub(f)
                                       installed = Ctl(Of TextBox)(f, "TextBox911").Text
                                       f.Close()
@@ -78,9 +78,19 @@
         Call New Form9().ShowDialog()
 
         Assert.That(Done())
-        Assert.That(Messages, [Is].EqualTo({"ウェルポイント設置本数を変更しますか？", "ウェルポイント設置本数は決定値以上を入力"}))
+        Assert.That(Messages, [Is].EqualTo({"ウェルポイント設置本数を変更しますか？", "ウェルポイント設置本数は決定値以上を入力", "ウェルポイント設置本数は決定値以上を入力"}))
         Assert.That(installed, [Is].EqualTo("80"))
         Assert.That(GetDouble(128), [Is].EqualTo(80))
+    End Sub
+
+    <Test> Public Sub Form9CancelAsksThenStaysOrClosesAsCancel()
+        Ui.Steps(OnForm(Of Form9)(Sub(f) Click(f, "Button902")), Answer(DialogResult.No),
+                 OnForm(Of Form9)(Sub(f) Click(f, "Button902")), Answer(DialogResult.Yes))
+        Dim result = New Form9().ShowDialog()
+
+        Assert.That(Done())
+        Assert.That(Messages, [Is].EqualTo({"入出力選択画面に戻りますか", "入出力選択画面に戻りますか"}))
+        Assert.That(result, [Is].EqualTo(DialogResult.Cancel))
     End Sub
 
     <Test> Public Sub Form10SavesTheSingleWellDrawdownAndProfile()

@@ -45,6 +45,17 @@
         Assert.That(shown)
     End Sub
 
+    <Test> Public Sub Form2ShowsAPartiallyPenetratingWellBesideADeepLayer()
+        Put(71, 2) : Put(72, 1)     ' IDO = 2 不完全貫入, FUTO = 1 不透水層が深い
+        Dim shown As Boolean
+        Ui.Steps(OnForm(Of Form2)(Sub(f)
+                                      shown = Checked(f, "RadioButton16", "RadioButton17")
+                                      f.Close()
+                                  End Sub))
+        Call New Form2().ShowDialog()
+        Assert.That(shown)
+    End Sub
+
     <Test> Public Sub Form2CancelAsksThenClearsTheChoicesOrCloses()
         Dim cleared As Boolean
         Ui.Steps(OnForm(Of Form2)(Sub(f) Click(f, "Button202")), Answer(DialogResult.Yes),
@@ -86,18 +97,21 @@
         Assert.That(NEW3, [Is].EqualTo(9999))
     End Sub
 
-    <Test> Public Sub Form3RejectsAPointCountOutside3To12AndAnEmptyCoordinate()
-        Dim [try] = Function(count As String, y3 As String) OnForm(Of Form3)(Sub(f)
-                                                                                SetText(f, "TextBox303", count, "TextBox304", "0", "TextBox305", "0", "TextBox306", "0", "TextBox307", "30", "TextBox308", "40", "TextBox309", y3)
-                                                                                Click(f, "Button301")
-                                                                            End Sub)
-        Ui.Steps([try]("2", "0"), Answer(DialogResult.OK), [try]("13", "0"), Answer(DialogResult.OK),
-                 [try]("3", ""), Answer(DialogResult.OK), OnForm(Of Form3)(Sub(f) f.Close()))
+    <Test> Public Sub Form3RejectsAPointCountOutside3To12AndAnEmptyOrNonNumericEntry()
+        Put(70, 2)      ' MODEL = 2: the length L is entered too
+        Dim [try] = Function(length As String, count As String, y3 As String) OnForm(Of Form3)(Sub(f)
+                                                                                                  SetText(f, "TextBox2", length, "TextBox303", count, "TextBox304", "0", "TextBox305", "0", "TextBox306", "0", "TextBox307", "30", "TextBox308", "40", "TextBox309", y3)
+                                                                                                  Click(f, "Button301")
+                                                                                              End Sub)
+        Ui.Steps([try]("abc", "3", "0"), Answer(DialogResult.OK), [try]("10", "2", "0"), Answer(DialogResult.OK),
+                 [try]("10", "13", "0"), Answer(DialogResult.OK), [try]("10", "3", ""), Answer(DialogResult.OK),
+                 OnForm(Of Form3)(Sub(f) f.Close()))
         Call New Form3().ShowDialog()
 
         Assert.That(Done())
-        Assert.That(Messages, [Is].EqualTo({"変化点数は3以上です", "変化点数は12以下です", "No.3のY座標が未入力です"}))
-        Assert.That(GetDouble(9), [Is].EqualTo(400), "the sample's area stays")
+        Assert.That(Messages(0), Does.Contain("""abc"""))
+        Assert.That(Messages.Skip(1), [Is].EqualTo({"変化点数は3以上です", "変化点数は12以下です", "No.3のY座標が未入力です"}))
+        Assert.That({GetDouble(8), GetDouble(9)}, [Is].EqualTo({4, 400}), "the sample's outline stays")
     End Sub
 
     Private Shared Sub Tier(ByVal f As Form, ByVal n As Integer, ByVal s As String, ByVal wells As String, ByVal kind As String, ByVal ParamArray xy() As Double)
@@ -131,11 +145,16 @@
         Assert.That(NEW6, [Is].EqualTo(9999))
     End Sub
 
-    <Test> Public Sub Form6RejectsDrawdownsShortOfThePlanAndAParallelTierWithout4Points()
+    <Test> Public Sub Form6RejectsANonNumericEntryDrawdownsShortOfThePlanAndAParallelTierWithout4Points()
+        Put(5, 2.0)     ' D(2) = 2: R is entered
         ' Form9 loads the planned drawdown s = 3.0 that Form6 checks the tiers against.
         Ui.Steps(OnForm(Of Form9)(Sub(f) f.Close()))
         Call New Form9().ShowDialog()
         Ui.Steps(OnForm(Of Form6)(Sub(f)
+                                      SetText(f, "TextBox602", "50", "TextBox604", "a")
+                                      Click(f, "Button601")
+                                  End Sub), Answer(DialogResult.OK),
+                 OnForm(Of Form6)(Sub(f)
                                       SetText(f, "TextBox604", "1")
                                       Tier(f, 1, "2.5", "10", "RadioButton601", 0, 0, 0, 10, 10, 10)
                                       Click(f, "Button601")
@@ -149,9 +168,10 @@
         Call New Form6().ShowDialog()
 
         Assert.That(Done())
-        Assert.That(Messages, [Is].EqualTo({"各段の水位低下量の合計が全体の計画低下量( 3 m)に達していませんので水位低下計画量を変更して下さい",
-                                          " 1段目の開放並列型の場合ヘッダーパイプ設置変化点数は4点で入力してください"}))
-        Assert.That(GetDouble(408), [Is].EqualTo(88), "the sample's header length stays")
+        Assert.That(Messages(0), Does.Contain("""a"""))
+        Assert.That(Messages.Skip(1), [Is].EqualTo({"各段の水位低下量の合計が全体の計画低下量( 3 m)に達していませんので水位低下計画量を変更して下さい",
+                                                  " 1段目の開放並列型の場合ヘッダーパイプ設置変化点数は4点で入力してください"}))
+        Assert.That({GetDouble(49), GetDouble(61), GetDouble(408)}, [Is].EqualTo({0, 0, 88}), "the sample's R and header length stay")
     End Sub
 
 End Class
