@@ -18,8 +18,6 @@ Public Class Form2
         FileGet(filenum, TITLE, 1)   'データ名
         FileGet(filenum, PONP, 2)    'ウェルポイントサイズ
 
-        I = 0
-        J = 3
         For I = 0 To 3
             J = I + 3
             FileGet(filenum, D(I), J)

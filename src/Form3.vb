@@ -58,13 +58,11 @@ Public Class Form3
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
             ' MsgBox returns 1 for OK.
             If Msg = 1 Then             'OK
-                Dim ff(0) As Integer
-                ff(0) = filenum
-                FileClose(ff)
+                FileClose(filenum)
                 Me.Close()
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
-                Dim newFrom As New Form2
-                newFrom.ShowDialog()    'フォーム2を表示
+                Dim newForm As New Form2
+                newForm.ShowDialog()    'フォーム2を表示
                 Exit Sub
             End If
         End If
@@ -77,9 +75,7 @@ Public Class Form3
         Next I
         ' MODEL is read here because the caption for D(1) = 1 depends on it.
         FileGet(filenum, MODEL, 70)        ' 計算モデル
-        Dim ff2(0) As Integer
-        ff2(0) = filenum
-        FileClose(ff2)
+        FileClose(filenum)
 
         ' D(1) modes: 1 = radius typed in, 2 = from area, 3 = from perimeter, 4 = larger of the
         ' two. Other values leave the caption unchanged.
@@ -140,9 +136,7 @@ Public Class Form3
         ' Records 708 and 709 hold the centroid X and Y.
         FileGet(filenum, D(22), 709)
 
-        Dim ff1(0) As Integer
-        ff1(0) = filenum
-        FileClose(ff1)
+        FileClose(filenum)
 
         ' Draws from the loaded D(5) and points before the text boxes are filled, so the stored
         ' outline shows on opening.
@@ -226,9 +220,7 @@ Public Class Form3
         If D(1) = 1 Then
             If TextBox302.Text = "" Then
                 Msg = MsgBox("データが未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-                Dim ffc(0) As Integer
-                ffc(0) = filenum
-                FileClose(ffc)
+                FileClose(filenum)
                 Exit Sub
             Else
                 D(4) = TextBox302.Text
@@ -238,9 +230,7 @@ Public Class Form3
         If MODEL = 2 Then
             If TextBox2.Text = "" Then
                 Msg = MsgBox("延長が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-                Dim ffc1(0) As Integer
-                ffc1(0) = filenum
-                FileClose(ffc1)
+                FileClose(filenum)
                 Exit Sub
             Else
                 ' LL takes the typed text by implicit conversion. Zero is accepted; only negative
@@ -248,9 +238,7 @@ Public Class Form3
                 LL = TextBox2.Text
                 If LL < 0 Then
                     Msg = MsgBox("延長は0以上です", MsgBoxStyle.OkOnly, "延長入力ミス")
-                    Dim ffc2(0) As Integer
-                    ffc2(0) = filenum
-                    FileClose(ffc2)
+                    FileClose(filenum)
                     Exit Sub
                 End If
             End If
@@ -259,9 +247,7 @@ Public Class Form3
         Msg = 0
         If TextBox303.Text = "" Then
             Msg = MsgBox("変化点数は入力必須データです", MsgBoxStyle.OkOnly, "変化点数入力ミス")
-            Dim ffc2(0) As Integer
-            ffc2(0) = filenum
-            FileClose(ffc2)
+            FileClose(filenum)
             Exit Sub
         End If
         ' The count must be 3 to 12: fewer cannot enclose an area, and the dialog has twelve rows.
@@ -279,9 +265,7 @@ Public Class Form3
         If Msg = 1 Then
             ' OK
             TextBoxCls()
-            Dim ff1(0) As Integer
-            ff1(0) = filenum
-            FileClose(ff1)
+            FileClose(filenum)
             Exit Sub
         End If
         ' Unused point slots are zeroed so that records for points beyond D(5) are saved as 0.
@@ -291,54 +275,42 @@ Public Class Form3
         Next I
         If TextBox304.Text = "" Then
             Msg = MsgBox("No.1のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff2(0) As Integer
-            ff2(0) = filenum
-            FileClose(ff2)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 0) = TextBox304.Text
         End If
         If TextBox305.Text = "" Then
             Msg = MsgBox("No.1のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff3(0) As Integer
-            ff3(0) = filenum
-            FileClose(ff3)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 0) = TextBox305.Text
         End If
         If TextBox306.Text = "" Then
             Msg = MsgBox("No.2のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff4(0) As Integer
-            ff4(0) = filenum
-            FileClose(ff4)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 1) = TextBox306.Text
         End If
         If TextBox307.Text = "" Then
             Msg = MsgBox("No.2のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff5(0) As Integer
-            ff5(0) = filenum
-            FileClose(ff5)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 1) = TextBox307.Text
         End If
         If TextBox308.Text = "" Then
             Msg = MsgBox("No.3のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff6(0) As Integer
-            ff6(0) = filenum
-            FileClose(ff6)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 2) = TextBox308.Text
         End If
         If TextBox309.Text = "" Then
             Msg = MsgBox("No.3のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff7(0) As Integer
-            ff7(0) = filenum
-            FileClose(ff7)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 2) = TextBox309.Text
@@ -348,18 +320,14 @@ Public Class Form3
         If D(5) = 3 Then GoTo InputEnd
         If TextBox310.Text = "" Then
             Msg = MsgBox("No.4のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff6(0) As Integer
-            ff6(0) = filenum
-            FileClose(ff6)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 3) = TextBox310.Text
         End If
         If TextBox311.Text = "" Then
             Msg = MsgBox("No.4のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff7(0) As Integer
-            ff7(0) = filenum
-            FileClose(ff7)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 3) = TextBox311.Text
@@ -367,18 +335,14 @@ Public Class Form3
         If D(5) = 4 Then GoTo InputEnd
         If TextBox312.Text = "" Then
             Msg = MsgBox("No.5のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff8(0) As Integer
-            ff8(0) = filenum
-            FileClose(ff8)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 4) = TextBox312.Text
         End If
         If TextBox313.Text = "" Then
             Msg = MsgBox("No.5のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff9(0) As Integer
-            ff9(0) = filenum
-            FileClose(ff9)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 4) = TextBox313.Text
@@ -386,18 +350,14 @@ Public Class Form3
         If D(5) = 5 Then GoTo InputEnd
         If TextBox314.Text = "" Then
             Msg = MsgBox("No.6のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff10(0) As Integer
-            ff10(0) = filenum
-            FileClose(ff10)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 5) = TextBox314.Text
         End If
         If TextBox315.Text = "" Then
             Msg = MsgBox("No.6のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff11(0) As Integer
-            ff11(0) = filenum
-            FileClose(ff11)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 5) = TextBox315.Text
@@ -405,18 +365,14 @@ Public Class Form3
         If D(5) = 6 Then GoTo InputEnd
         If TextBox316.Text = "" Then
             Msg = MsgBox("No.7のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff12(0) As Integer
-            ff12(0) = filenum
-            FileClose(ff12)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 6) = TextBox316.Text
         End If
         If TextBox317.Text = "" Then
             Msg = MsgBox("No.7のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff13(0) As Integer
-            ff13(0) = filenum
-            FileClose(ff13)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 6) = TextBox317.Text
@@ -424,18 +380,14 @@ Public Class Form3
         If D(5) = 7 Then GoTo InputEnd
         If TextBox318.Text = "" Then
             Msg = MsgBox("No.8のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff14(0) As Integer
-            ff14(0) = filenum
-            FileClose(ff14)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 7) = TextBox318.Text
         End If
         If TextBox319.Text = "" Then
             Msg = MsgBox("No.8のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff15(0) As Integer
-            ff15(0) = filenum
-            FileClose(ff15)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 7) = TextBox319.Text
@@ -443,18 +395,14 @@ Public Class Form3
         If D(5) = 8 Then GoTo InputEnd
         If TextBox320.Text = "" Then
             Msg = MsgBox("No.9のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff16(0) As Integer
-            ff16(0) = filenum
-            FileClose(ff16)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 8) = TextBox320.Text
         End If
         If TextBox321.Text = "" Then
             Msg = MsgBox("No.9のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff17(0) As Integer
-            ff17(0) = filenum
-            FileClose(ff17)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 8) = TextBox321.Text
@@ -462,18 +410,14 @@ Public Class Form3
         If D(5) = 9 Then GoTo InputEnd
         If TextBox322.Text = "" Then
             Msg = MsgBox("No.10のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff18(0) As Integer
-            ff18(0) = filenum
-            FileClose(ff18)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 9) = TextBox322.Text
         End If
         If TextBox323.Text = "" Then
             Msg = MsgBox("No.10のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff19(0) As Integer
-            ff19(0) = filenum
-            FileClose(ff19)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 9) = TextBox323.Text
@@ -481,18 +425,14 @@ Public Class Form3
         If D(5) = 10 Then GoTo InputEnd
         If TextBox324.Text = "" Then
             Msg = MsgBox("No.11のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff19(0) As Integer
-            ff19(0) = filenum
-            FileClose(ff19)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 10) = TextBox324.Text
         End If
         If TextBox325.Text = "" Then
             Msg = MsgBox("No.11のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff20(0) As Integer
-            ff20(0) = filenum
-            FileClose(ff20)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 10) = TextBox325.Text
@@ -500,18 +440,14 @@ Public Class Form3
         If D(5) = 11 Then GoTo InputEnd
         If TextBox326.Text = "" Then
             Msg = MsgBox("No.12のX座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff19(0) As Integer
-            ff19(0) = filenum
-            FileClose(ff19)
+            FileClose(filenum)
             Exit Sub
         Else
             X(0, 11) = TextBox326.Text
         End If
         If TextBox327.Text = "" Then
             Msg = MsgBox("No.12のY座標が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
-            Dim ff20(0) As Integer
-            ff20(0) = filenum
-            FileClose(ff20)
+            FileClose(filenum)
             Exit Sub
         Else
             Y(0, 11) = TextBox327.Text
@@ -540,9 +476,7 @@ InputEnd:
         GraphicsCALC()
         ' MsgBox returns 7 for No; nothing is saved and the dialog stays open for new input.
         If Msg = 7 Then     'NO
-            Dim ff1(0) As Integer
-            ff1(0) = filenum
-            FileClose(ff1)
+            FileClose(filenum)
             TextBoxCls()
             PictureBoxCls()
             Return
@@ -625,9 +559,7 @@ InputEnd:
         ' 重心
         FilePut(1, D(21), 708)
         FilePut(1, D(22), 709)
-        Dim ff(0) As Integer
-        ff(0) = filenum
-        FileClose(ff)
+        FileClose(filenum)
         ' NEW3 = 9999 marks the area, perimeter, centroid and radius as computed.
         NEW3 = 9999     ' 面積、周長、重心、形状範囲計算済
         Me.Close()
@@ -644,9 +576,7 @@ InputError:
             ByVal e As System.EventArgs) Handles Button302.Click
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
         If Msg = 7 Then     'NO
-            Dim ff1(0) As Integer
-            ff1(0) = filenum
-            FileClose(ff1)
+            FileClose(filenum)
             Me.Close()       ' フォーム２へ戻る
         Else
             TextBoxCls()
@@ -1115,9 +1045,7 @@ InputError:
     ''' </summary>
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         ' 座標図ズーム処理
-        Dim comboText As String
-        comboText = ComboBox6.Text
-        Select Case comboText
+        Select Case ComboBox6.Text
             Case "自動"
                 GSCALE = 1
             Case "500%"

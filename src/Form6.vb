@@ -42,9 +42,7 @@ Partial Public Class Form6
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
 
         If Msg = 7 Then
-            Dim xy(0) As Integer
-            xy(0) = filenum
-            FileClose(xy)
+            FileClose(filenum)
             'フォームを閉じてメニューへ
             Me.Close()
 

@@ -294,14 +294,13 @@ Public Class Form9
                             TEKIYOU = 6
                         Else
                             RAMDA2 = NAISUI / C(3)
-                            Dim I4 As Double = RAMDA2
                             ' RAMDA1 comes from a piecewise-linear table over RAMDA2 with points
                             ' 0→2, 0.04→1.5, 0.06→1.25, 0.1→1, 0.2→0.7, 0.28→0.5, 0.4→0.35,
                             ' 0.6→0.15, 0.8→0.05 and 1→0. For example, 0.15 gives 0.85.
                             ' Neighbouring pieces meet at their shared ends, so Select Case taking
                             ' the first match changes nothing there. Outside 0 to 1 no case
                             ' matches, and RAMDA1 keeps the value read from record 77.
-                            Select Case I4
+                            Select Case RAMDA2
                                 Case 0 To 0.04
                                     RAMDA1 = 2 - 0.5 * RAMDA2 / 0.04
                                 Case 0.04 To 0.06
