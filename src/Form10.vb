@@ -140,8 +140,7 @@ Public Class Form10
     Private Sub Button1002_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1002.Click
 
         Msg = MsgBox("入出力選択画面に戻りますか", MsgBoxStyle.YesNo, "選択画面に戻る")
-        ' 6 is the Yes result of MsgBox.
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             FileClose(filenum)
             Me.Close()
         Else

@@ -13,9 +13,9 @@ Public Class Form3
     ''' </summary>
     Public Const WH_CBT As Integer = 5
     Private Const HCBT_ACTIVATE As Integer = 5
-    Private Const SWP_NOSIZE As Integer = &H1
-    Private Const SWP_NOZORDER As Integer = &H4
-    Private Const SWP_NOACTIVATE As Integer = &H10
+    Public Const SWP_NOSIZE As Integer = &H1
+    Public Const SWP_NOZORDER As Integer = &H4
+    Public Const SWP_NOACTIVATE As Integer = &H10
     Public Const GWL_HINSTANCE As Integer = -6
     ''' <summary>
     ''' Handle returned by SetWindowsHookEx; CBTProc uses it to unhook itself after the first
@@ -56,8 +56,7 @@ Public Class Form3
         ' user is sent to Form2 instead of this dialog.
         If NEW3 = 999 And NEW2 <> 9999 Then
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-            ' MsgBox returns 1 for OK.
-            If Msg = 1 Then             'OK
+            If Msg = MsgBoxResult.Ok Then
                 FileClose(filenum)
                 Me.Close()
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -243,7 +242,7 @@ Public Class Form3
                 End If
             End If
         End If
-        ' Msg is reset here so that only the two range messages below can make it 1.
+        ' Msg is reset here so that only the two range messages below can make it OK.
         Msg = 0
         If TextBox303.Text = "" Then
             Msg = MsgBox("変化点数は入力必須データです", MsgBoxStyle.OkOnly, "変化点数入力ミス")
@@ -260,10 +259,9 @@ Public Class Form3
             D(5) = 0
             Msg = MsgBox("変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
         End If
-        ' Msg is 1 only when a range message was shown, so a valid count falls through; it is
+        ' Msg is OK only when a range message was shown, so a valid count falls through; it is
         ' saved to record 8 with the outline.
-        If Msg = 1 Then
-            ' OK
+        If Msg = MsgBoxResult.Ok Then
             TextBoxCls()
             FileClose(filenum)
             Exit Sub
@@ -474,8 +472,8 @@ InputEnd:
         'D(6)=面積　@　D(7)=周長　@　D(8)=等価半径　@　D(9)=拡張半径
         'D(10)=形状範囲/NEWの3=999        ' D(21)=重心座標(GX)　@　D(22)=重心座標(GY)
         GraphicsCALC()
-        ' MsgBox returns 7 for No; nothing is saved and the dialog stays open for new input.
-        If Msg = 7 Then     'NO
+        ' On No nothing is saved and the dialog stays open for new input.
+        If Msg = MsgBoxResult.No Then
             FileClose(filenum)
             TextBoxCls()
             PictureBoxCls()
@@ -545,20 +543,20 @@ InputEnd:
         ' Writes D(4) to D(10) back to records 7 to 13, the same layout Form3_Load reads.
         J = 7
         For I = 4 To 10
-            FilePut(1, D(I), J)
+            FilePut(filenum, D(I), J)
             J = J + 1
         Next I
         ' All twelve point slots are written, including the zeroed ones past D(5).
         J = 14
         For I = 0 To 11
-            FilePut(1, X(0, I), J)
-            FilePut(1, Y(0, I), J + 1)
+            FilePut(filenum, X(0, I), J)
+            FilePut(filenum, Y(0, I), J + 1)
             J = J + 2
         Next I
-        FilePut(1, LL, 75)
+        FilePut(filenum, LL, 75)
         ' 重心
-        FilePut(1, D(21), 708)
-        FilePut(1, D(22), 709)
+        FilePut(filenum, D(21), 708)
+        FilePut(filenum, D(22), 709)
         FileClose(filenum)
         ' NEW3 = 9999 marks the area, perimeter, centroid and radius as computed.
         NEW3 = 9999     ' 面積、周長、重心、形状範囲計算済
@@ -575,7 +573,7 @@ InputError:
     Private Sub Button302_Click(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) Handles Button302.Click
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
-        If Msg = 7 Then     'NO
+        If Msg = MsgBoxResult.No Then
             FileClose(filenum)
             Me.Close()       ' フォーム２へ戻る
         Else
@@ -669,7 +667,7 @@ InputError:
         End If
         ' Enter is already marked handled above, so the multiline box does not get a line break;
         ' focus moves on to the next field.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox303.Focus()
             Exit Sub
         End If
@@ -681,7 +679,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox304.Focus()
             Exit Sub
         End If
@@ -693,7 +691,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox305.Focus()
             Exit Sub
         End If
@@ -705,7 +703,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox306.Focus()
             Exit Sub
         End If
@@ -717,7 +715,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox307.Focus()
             Exit Sub
         End If
@@ -729,7 +727,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox308.Focus()
             Exit Sub
         End If
@@ -741,7 +739,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox309.Focus()
             Exit Sub
         End If
@@ -753,7 +751,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox310.Focus()
             Exit Sub
         End If
@@ -765,7 +763,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox311.Focus()
             Exit Sub
         End If
@@ -778,7 +776,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox312.Focus()
             Exit Sub
         End If
@@ -790,7 +788,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox313.Focus()
             Exit Sub
         End If
@@ -802,7 +800,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox314.Focus()
             Exit Sub
         End If
@@ -815,7 +813,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox315.Focus()
             Exit Sub
         End If
@@ -827,7 +825,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox316.Focus()
             Exit Sub
         End If
@@ -839,7 +837,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox317.Focus()
             Exit Sub
         End If
@@ -851,7 +849,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox318.Focus()
             Exit Sub
         End If
@@ -863,7 +861,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox319.Focus()
             Exit Sub
         End If
@@ -875,7 +873,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox320.Focus()
             Exit Sub
         End If
@@ -887,7 +885,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox321.Focus()
             Exit Sub
         End If
@@ -899,7 +897,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox322.Focus()
             Exit Sub
         End If
@@ -911,7 +909,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox323.Focus()
             Exit Sub
         End If
@@ -923,7 +921,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox324.Focus()
             Exit Sub
         End If
@@ -934,7 +932,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox325.Focus()
             Exit Sub
         End If
@@ -946,7 +944,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox326.Focus()
             Exit Sub
         End If
@@ -957,7 +955,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox327.Focus()
             Exit Sub
         End If
@@ -969,7 +967,7 @@ InputError:
             ' イベントをキャンセルする
             e.Handled = True
         End If
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Enter in the last Y field wraps back to the first X field, not to the point count.
             TextBox304.Focus()
             Exit Sub

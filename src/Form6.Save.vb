@@ -481,9 +481,9 @@ LABEL49:
         Dim hInstance As IntPtr     '(1)インスタンスハンドル
         Dim threadId As Integer     '(2)スレッドの識別子
 
-        ' -6 is GWL_HINSTANCE, the module handle of this window. The hook is limited to the
-        ' current thread, so only this UI thread's windows pass through CBTProc.
-        hInstance = Form3.GetWindowLong(Me.Handle, -6)
+        ' The module handle of this window. The hook is limited to the current thread, so only
+        ' this UI thread's windows pass through CBTProc.
+        hInstance = Form3.GetWindowLong(Me.Handle, Form3.GWL_HINSTANCE)
         threadId = Form3.GetCurrentThreadId()
 
         ' フック開始

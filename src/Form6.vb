@@ -37,11 +37,10 @@ Partial Public Class Form6
 
     'メッセージボックス　データ再入力
     Private Sub Button602_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button602.Click
-        ' A MsgBox result of 7 is No, which closes the open file and leaves. Yes clears the
-        ' entries for re-input.
+        ' No closes the open file and leaves. Yes clears the entries for re-input.
         Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
 
-        If Msg = 7 Then
+        If Msg = MsgBoxResult.No Then
             FileClose(filenum)
             'フォームを閉じてメニューへ
             Me.Close()
@@ -225,7 +224,7 @@ Partial Public Class Form6
 
         ' Enter moves along 602, 604, 605, 606 and 607, ending at DataGrid1. The other groups end
         ' at DataGrid2 to DataGrid5.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox604.Focus()
         End If
     End Sub
@@ -235,7 +234,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox605.Focus()
         End If
     End Sub
@@ -245,7 +244,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox606.Focus()
         End If
     End Sub
@@ -255,7 +254,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox607.Focus()
         End If
     End Sub
@@ -265,7 +264,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             DataGrid1.Focus()
         End If
@@ -276,7 +275,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox609.Focus()
         End If
     End Sub
@@ -286,7 +285,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox610.Focus()
         End If
     End Sub
@@ -296,7 +295,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             DataGrid2.Focus()
         End If
@@ -307,7 +306,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox612.Focus()
         End If
     End Sub
@@ -317,7 +316,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox613.Focus()
         End If
     End Sub
@@ -327,7 +326,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             DataGrid3.Focus()
         End If
@@ -338,7 +337,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox615.Focus()
         End If
     End Sub
@@ -348,7 +347,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox616.Focus()
         End If
     End Sub
@@ -358,7 +357,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             DataGrid4.Focus()
         End If
@@ -369,7 +368,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox618.Focus()
         End If
     End Sub
@@ -379,7 +378,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox619.Focus()
         End If
     End Sub
@@ -389,7 +388,7 @@ Partial Public Class Form6
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
             DataGrid5.Focus()
         End If
@@ -475,7 +474,7 @@ Partial Public Class Form6
             Dim posX As Integer = 600
             Dim posY As Integer = 600
 
-            Call Form3.SetWindowPos(wParam, IntPtr.Zero, posX, posY, 0, 0, 21)
+            Call Form3.SetWindowPos(wParam, IntPtr.Zero, posX, posY, 0, 0, Form3.SWP_NOSIZE Or Form3.SWP_NOZORDER Or Form3.SWP_NOACTIVATE)
 
             Form3.UnhookWindowsHookEx(intHookProcHandle)
         End If

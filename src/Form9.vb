@@ -111,7 +111,7 @@ Public Class Form9
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
         Msg = MsgBox("ウェルポイント設置本数を変更しますか？", MsgBoxStyle.YesNo, "ウェルポイント設置本数の変更")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             Do
                 ' The prompt repeats until the entry is at least the required count C(21).
                 DAT1 = InputBox("ウェルポイント設置本数を入力してください", "ウェルポイント設置本数を入力", , 384, 344)
@@ -333,7 +333,7 @@ Public Class Form9
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
         Msg = MsgBox("ウェルポイント設置本数を変更しますか？", MsgBoxStyle.YesNo, "ウェルポイント設置本数の変更")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             Do
                 DAT1 = InputBox("ウェルポイント設置本数を入力してください", "ウェルポイント設置本数を入力", , 384, 344)
                 U(24) = Val(DAT1)
@@ -462,7 +462,7 @@ Public Class Form9
 
     Private Sub Button902_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button902.Click
         Msg = MsgBox("入出力選択画面に戻りますか", MsgBoxStyle.YesNo, "選択画面に戻る")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             FileClose(filenum)
             Me.Close()
             Exit Sub
@@ -527,7 +527,7 @@ Public Class Form9
 
     Private Sub Label909_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label909.Click
         Msg = MsgBox("ウェルポイント設置本数を変更しますか？", MsgBoxStyle.YesNo, "ウェルポイント設置本数の変更")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             ' The installed count is changed on Form6, which is shown without waiting for it to
             ' close.
             Dim frm As New Form6     '別のフォームのインスタンスを生成
@@ -541,7 +541,7 @@ Public Class Form9
     Private Sub Label918_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label918.Click
         If D(0) = 1 Then Exit Sub
         Msg = MsgBox("ウェルポイント設置本数を変更しますか？", MsgBoxStyle.YesNo, "ウェルポイント設置本数の変更")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             Dim frm As New Form6     '別のフォームのインスタンスを生成
             frm.Show()
             Exit Sub
@@ -552,7 +552,7 @@ Public Class Form9
 
     Private Sub Button904_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button904.Click
         Msg = MsgBox("ウェルポイント設置本数を変更しますか？", MsgBoxStyle.YesNo, "ウェルポイント設置本数の変更")
-        If Msg = 6 Then
+        If Msg = MsgBoxResult.Yes Then
             Dim frm As New Form6     '別のフォームのインスタンスを生成
             frm.Show()
             Exit Sub
