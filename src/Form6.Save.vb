@@ -7,8 +7,8 @@ Partial Public Class Form6
         ' or the No answer at the end.
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
-        ' An entry that is no number is reported at LABEL190, which closes the file too.
-        On Error GoTo LABEL190
+        ' An entry that is no number is reported at InputError, which closes the file too.
+        On Error GoTo InputError
         Call PictureBoxCls()
         If D(2) = 2 Then
             If TextBox602.Text = "" Then
@@ -67,12 +67,12 @@ Partial Public Class Form6
                 FileClose(filenum)
                 Exit Sub
             End If
-            ' More than 12 points goes to LABEL180 instead of exiting, so this form is replaced by
-            ' a fresh one. The save layout holds only 12 points per tier.
+            ' More than 12 points goes to TooManyPoints instead of exiting, so this form is replaced
+            ' by a fresh one. The save layout holds only 12 points per tier.
             If D(31) > 12 Then
                 Msg2 = MsgBox("第1断目の変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
                 FileClose(filenum)
-                GoTo LABEL180
+                GoTo TooManyPoints
             End If
         End If
         ' If no button in this group is checked, D(23) keeps whatever value it had before.
@@ -88,7 +88,7 @@ Partial Public Class Form6
             End If
         End If
         ' D(13) is the tier count; the fields of tiers above it are not read.
-        If D(13) = 1 Then GoTo LABEL88
+        If D(13) = 1 Then GoTo CheckTiers
         If TextBox608.Text = "" Then
             Msg2 = MsgBox("第2断目の水位低下計画量が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
             FileClose(filenum)
@@ -118,7 +118,7 @@ Partial Public Class Form6
                 Msg2 = MsgBox("第2断目の変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
                 FileClose(filenum)
 
-                GoTo LABEL180
+                GoTo TooManyPoints
             End If
         End If
         If RadioButton603.Checked Then
@@ -134,7 +134,7 @@ Partial Public Class Form6
         End If
 
 
-        If D(13) = 2 Then GoTo LABEL88
+        If D(13) = 2 Then GoTo CheckTiers
         If TextBox611.Text = "" Then
             Msg2 = MsgBox("第3断目の水位低下計画量が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
             FileClose(filenum)
@@ -163,7 +163,7 @@ Partial Public Class Form6
             If D(33) > 12 Then
                 Msg2 = MsgBox("第3断目の変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
                 FileClose(filenum)
-                GoTo LABEL180
+                GoTo TooManyPoints
             End If
         End If
         If RadioButton605.Checked Then
@@ -177,7 +177,7 @@ Partial Public Class Form6
                 End If
             End If
         End If
-        If D(13) = 3 Then GoTo LABEL88
+        If D(13) = 3 Then GoTo CheckTiers
         If TextBox614.Text = "" Then
             Msg2 = MsgBox("第4断目の水位低下計画量が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
             FileClose(filenum)
@@ -206,7 +206,7 @@ Partial Public Class Form6
             If D(34) > 12 Then
                 Msg2 = MsgBox("第4断目の変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
                 FileClose(filenum)
-                GoTo LABEL180
+                GoTo TooManyPoints
             End If
         End If
         If RadioButton607.Checked Then
@@ -220,7 +220,7 @@ Partial Public Class Form6
                 End If
             End If
         End If
-        If D(13) = 4 Then GoTo LABEL88
+        If D(13) = 4 Then GoTo CheckTiers
         If TextBox617.Text = "" Then
             Msg2 = MsgBox("第5断目の水位低下計画量が未入力です", MsgBoxStyle.OkOnly, "データ入力ミス")
             FileClose(filenum)
@@ -249,7 +249,7 @@ Partial Public Class Form6
             If D(35) > 12 Then
                 Msg2 = MsgBox("第5断目の変化点数は12以下です", MsgBoxStyle.OkOnly, "変化点数入力ミス")
                 FileClose(filenum)
-                GoTo LABEL180
+                GoTo TooManyPoints
             End If
         End If
         If RadioButton609.Checked Then
@@ -265,7 +265,7 @@ Partial Public Class Form6
         End If
 ' Second pass over every entered tier: values must be positive, type 3 needs exactly 4 points and
 ' type 2 needs at least 2 wells.
-LABEL88:
+CheckTiers:
         SUII = 0
         For I = 0 To D(13) - 1
             ANS1 = Str(I + 1) & "段目の水位低下計画量が未入力です"
@@ -275,23 +275,23 @@ LABEL88:
             ANS5 = Str(I + 1) & "段目の開放並列型の場合ヘッダーパイプ設置変化点数は4点で入力してください"
             If T(I) <= 0 Then
                 Msg2 = MsgBox(ANS1, MsgBoxStyle.OkOnly, "データ入力ミス")
-                GoTo LABEL170
+                GoTo InputRejected
             End If
             If W(0, I) <= 0 Then
                 Msg2 = MsgBox(ANS2, MsgBoxStyle.OkOnly, "データ入力ミス")
-                GoTo LABEL170
+                GoTo InputRejected
             End If
             If D(I + 31) <= 0 Then
                 Msg2 = MsgBox(ANS3, MsgBoxStyle.OkOnly, "データ入力ミス")
-                GoTo LABEL170
+                GoTo InputRejected
             End If
             If D(I + 23) = 3 And (D(I + 31) < 4 Or D(I + 31) > 4) Then
                 Msg2 = MsgBox(ANS5, MsgBoxStyle.OkOnly, "データ入力ミス")
-                GoTo LABEL170
+                GoTo InputRejected
             End If
             If D(I + 23) = 2 And W(0, I) <= 1 Then
                 Msg2 = MsgBox(ANS4, MsgBoxStyle.OkOnly, "データ入力ミス")
-                GoTo LABEL170
+                GoTo InputRejected
             End If
             SUII = SUII + T(I)
         Next I
@@ -312,12 +312,12 @@ LABEL88:
                 Exit Sub
             End If
         End If
-        GoTo LABEL50
-LABEL170:
+        GoTo ReadPoints
+InputRejected:
         FileClose(filenum)
         Exit Sub
 
-LABEL50:
+ReadPoints:
         ' Tiers 1 to 8 and points 0 to 11 are cleared so unentered tiers and unused points save as
         ' zero.
         For I = 1 To 8
@@ -350,7 +350,7 @@ LABEL50:
                 Y(1, I) = CDbl(DataGrid1.Item(I, 2))
             End If
         Next I
-        If D(13) = 1 Then GoTo LABEL49
+        If D(13) = 1 Then GoTo PipeLengths
 
         For I = 0 To D(32) - 1
 
@@ -372,7 +372,7 @@ LABEL50:
                 Y(2, I) = CDbl(DataGrid2.Item(I, 2))
             End If
         Next I
-        If D(13) = 2 Then GoTo LABEL49
+        If D(13) = 2 Then GoTo PipeLengths
         For I = 0 To D(33) - 1
 
             ANS1 = "第3断目No." & Str(I + 1) & "のX座標が未入力でが未入力です"
@@ -393,7 +393,7 @@ LABEL50:
                 Y(3, I) = CDbl(DataGrid3.Item(I, 2))
             End If
         Next I
-        If D(13) = 3 Then GoTo LABEL49
+        If D(13) = 3 Then GoTo PipeLengths
         For I = 0 To D(34) - 1
 
             ANS1 = "第4断目No." & Str(I + 1) & "のX座標が未入力でが未入力です"
@@ -414,7 +414,7 @@ LABEL50:
                 Y(4, I) = CDbl(DataGrid4.Item(I, 2))
             End If
         Next I
-        If D(13) = 4 Then GoTo LABEL49
+        If D(13) = 4 Then GoTo PipeLengths
         For I = 0 To D(35) - 1
 
             ANS1 = "第5断目No." & Str(I + 1) & "のX座標が未入力でが未入力です"
@@ -436,7 +436,7 @@ LABEL50:
             End If
         Next I
 
-LABEL49:
+PipeLengths:
         For I = 1 To D(13)
             W(1, I - 1) = 0
             ' Type 3 sums two separate runs, points 0-1 and points 2-3, which is why the earlier
@@ -554,14 +554,14 @@ LABEL49:
         Exit Sub
 ' Reached only when a point count exceeds 12, after the file is already closed. ShowDialog blocks
 ' until the new form is closed.
-LABEL180:
+TooManyPoints:
         Me.Close()
         Me.DialogResult = DialogResult.OK
         Dim newForm As New Form6
         newForm.ShowDialog()
         Exit Sub
 ' Reached when an entry cannot be converted to a number.
-LABEL190:
+InputError:
         Msg2 = MsgBox(Err.Description, MsgBoxStyle.OkOnly, "データ入力ミス")
         FileClose(filenum)
     End Sub
