@@ -337,7 +337,7 @@ Public Class Form10
         U1 = (U(31) ^ 2 * U(8)) / (4 * T(19) * U(9))
         ' Example: U1=0.01 gives ln(2.25/0.04) = ln(56.25) ≈ 4.03. Once U1 reaches 0.5625 the log
         ' is zero or negative, so SD is not positive. U1 must be above zero for the log to exist.
-        Q11 = Math.Log((2.25 / (4 * U1)))
+        Q11 = Math.Log(2.25 / (4 * U1))
         U(28) = 0.0796 * U(30) * Q11 / T(19)
         T(17) = 4 * Math.PI * U(7) * T(18) / U(30) * U(2)
         T(16) = Math.Exp(-T(17) - 0.5772)
@@ -634,7 +634,7 @@ Public Class Form10
                 Next
             Case 8
                 For I = 0 To 39
-                    L(0, I) = C(27) + L11 * (I)
+                    L(0, I) = C(27) + L11 * I
                     ' The last point is forced to 0 so the curve ends on the original water table
                     ' at R.
                     If I = 39 Then
@@ -647,7 +647,7 @@ Public Class Form10
             Case 9
                 FORU = 0.73 + 0.27 * (C(4) / C(2))
                 For I = 0 To 39
-                    L(0, I) = C(27) + L11 * (I)
+                    L(0, I) = C(27) + L11 * I
                     If I = 39 Then
                         SX(0, I) = 0
                     Else
@@ -658,7 +658,7 @@ Public Class Form10
 
             Case 10
                 For I = 0 To 39
-                    L(0, I) = C(27) + L11 * (I)
+                    L(0, I) = C(27) + L11 * I
                     SX(0, I) = C(4) * ((C(28) - L(0, I)) / (C(28) - C(27)))
                     A = SX(0, I)
                 Next
@@ -852,9 +852,9 @@ Public Class Form10
         For I = 0 To 39
             ' Same spacing as the steady profile. Each point uses the transient SD formula with r
             ' replaced by the distance L.
-            L(1, I) = U(31) + L11 * (I)
+            L(1, I) = U(31) + L11 * I
             U1 = (L(1, I) ^ 2 * U(8)) / (4 * T(19) * U(9))
-            Q11 = Math.Log((2.25 / (4 * U1)))
+            Q11 = Math.Log(2.25 / (4 * U1))
             SX(1, I) = 0.0796 * U(30) * Q11 / T(19)
         Next
         ' Forced to 0 so the curve ends on the original water table at R; the formula alone need

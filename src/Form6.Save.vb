@@ -327,7 +327,7 @@ ReadPoints:
             Next I1
         Next I
         For I = 0 To 7
-            W(1, (I)) = 0
+            W(1, I) = 0
         Next I
         For I = 0 To D(31) - 1
 
@@ -450,7 +450,7 @@ PipeLengths:
                 ' Consecutive points are joined. At the last point, type 1 adds the segment back
                 ' to point 0 and type 2 adds nothing. With the four points above, type 1 gives
                 ' 10+5+10+5 = 30 and type 2 gives 25.
-                For I1 = 1 To D(30 + (I))
+                For I1 = 1 To D(30 + I)
                     If I1 = D(30 + I) Then
                         If D(22 + I) = 1 Then
                             L11 = Math.Sqrt((X(I, I1 - 1) - X(I, 0)) ^ 2 + (Y(I, I1 - 1) - Y(I, 0)) ^ 2)
@@ -476,8 +476,8 @@ PipeLengths:
         Next I
         ' This is the mean of the tier-1 change points; the four points above give (5, 2.5). D(31)
         ' is at least 2 here, so the division is never by zero.
-        D(14) = D1 / (D(31))
-        D(15) = C1 / (D(31))
+        D(14) = D1 / D(31)
+        D(15) = C1 / D(31)
         Dim hInstance As IntPtr     '(1)インスタンスハンドル
         Dim threadId As Integer     '(2)スレッドの識別子
 
