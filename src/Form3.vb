@@ -12,7 +12,7 @@ Public Class Form3
     ''' window without resizing, reordering or activating it.
     ''' </summary>
     Public Const WH_CBT As Integer = 5
-    Private Const HCBT_ACTIVATE As Integer = 5
+    Public Const HCBT_ACTIVATE As Integer = 5
     Public Const SWP_NOSIZE As Integer = &H1
     Public Const SWP_NOZORDER As Integer = &H4
     Public Const SWP_NOACTIVATE As Integer = &H10

@@ -468,8 +468,7 @@ Partial Public Class Form6
         'nCodeがHCBT_ACTIVATEの時ウィンドウの位置を変更する
         On Error Resume Next
 
-        Const HCBT_ACTIVATE As Integer = 5
-        If nCode = HCBT_ACTIVATE Then
+        If nCode = Form3.HCBT_ACTIVATE Then
 
             Dim posX As Integer = 600
             Dim posY As Integer = 600
